@@ -9,7 +9,7 @@ Public Class Form1
     Dim strOutputDecrypt As String
     Dim fsInput As FileStream
     Dim fsOutput As FileStream
-    Dim f1, f2 As String
+    Dim strFileNameToShield, strUnShieldedFileName As String
 
     Private Function CreateKey(ByVal strPassword As String) As Byte()
         Dim chrData() As Char = strPassword.ToCharArray
@@ -66,9 +66,9 @@ Public Class Form1
 
             Const BLOCK_SIZE As Integer = 4096
             Dim bytBuffer(BLOCK_SIZE) As Byte
-            Dim bytTemp As Integer
-            Dim long_Size As Long = 0
-            Dim long_Pos As Long = fsInput.Length
+            Dim intBytesRead As Integer
+            Dim lngBytesProcessed As Long = 0
+            Dim lngFileLength As Long = fsInput.Length
 
             Dim Aes As New System.Security.Cryptography.RijndaelManaged
 
@@ -86,10 +86,10 @@ Public Class Form1
                         CryptoStreamMode.Write)
             End Select
 
-            Do While long_Size < long_Pos
-                bytTemp = fsInput.Read(bytBuffer, 0, BLOCK_SIZE)
-                CryptoStream.Write(bytBuffer, 0, bytTemp)
-                long_Size = long_Size + bytTemp
+            Do While lngBytesProcessed < lngFileLength
+                intBytesRead = fsInput.Read(bytBuffer, 0, BLOCK_SIZE)
+                CryptoStream.Write(bytBuffer, 0, intBytesRead)
+                lngBytesProcessed = lngBytesProcessed + intBytesRead
             Loop
 
             CryptoStream.Close()
@@ -121,7 +121,7 @@ Public Class Form1
         If Open.ShowDialog = Windows.Forms.DialogResult.OK Then
             SInput.Text = Open.FileName
             SOutput.Clear()
-            f1 = Path.GetFileName(SInput.Text)
+            strFileNameToShield = Path.GetFileName(SInput.Text)
         End If
     End Sub
 
@@ -133,9 +133,9 @@ Public Class Form1
         Folder.Description = "Please select an output folder:"
         If Folder.ShowDialog = Windows.Forms.DialogResult.OK Then
             If Folder.SelectedPath.EndsWith("\") Then
-                SOutput.Text = Folder.SelectedPath + f1 + ".jsn"
+                SOutput.Text = Folder.SelectedPath + strFileNameToShield + ".jsn"
             Else
-                SOutput.Text = Folder.SelectedPath + "\" + f1 + ".jsn"
+                SOutput.Text = Folder.SelectedPath + "\" + strFileNameToShield + ".jsn"
             End If
         End If
     End Sub
@@ -158,7 +158,7 @@ Public Class Form1
         If Open.ShowDialog = Windows.Forms.DialogResult.OK Then
             UInput.Text = Open.FileName
             UOutput.Clear()
-            f2 = Path.GetFileNameWithoutExtension(UInput.Text)
+            strUnShieldedFileName = Path.GetFileNameWithoutExtension(UInput.Text)
         End If
     End Sub
 
@@ -170,9 +170,9 @@ Public Class Form1
         Folder.Description = "Please select an output folder:"
         If Folder.ShowDialog = Windows.Forms.DialogResult.OK Then
             If Folder.SelectedPath.EndsWith("\") Then
-                UOutput.Text = Folder.SelectedPath + f2
+                UOutput.Text = Folder.SelectedPath + strUnShieldedFileName
             Else
-                UOutput.Text = Folder.SelectedPath + "\" + f2
+                UOutput.Text = Folder.SelectedPath + "\" + strUnShieldedFileName
             End If
         End If
     End Sub
