@@ -13,8 +13,7 @@ Public Class Form1
 
     Private Function CreateKey(ByVal strPassword As String) As Byte()
         Dim chrData() As Char = strPassword.ToCharArray
-        Dim intLength As Integer = chrData.GetUpperBound(0)
-        Dim bytDataToHash(intLength) As Byte
+        Dim bytDataToHash(chrData.GetUpperBound(0)) As Byte
         Dim i As Integer
 
         For i = 0 To chrData.GetUpperBound(0)
@@ -34,8 +33,7 @@ Public Class Form1
     Private Function CreateIV(ByVal strPassword As String) As Byte()
 
         Dim chrData() As Char = strPassword.ToCharArray
-        Dim intLength As Integer = chrData.GetUpperBound(0)
-        Dim bytDataToHash(intLength) As Byte
+        Dim bytDataToHash(chrData.GetUpperBound(0)) As Byte
 
         For i As Integer = 0 To chrData.GetUpperBound(0)
             bytDataToHash(i) = Asc(chrData(i))
